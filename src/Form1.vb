@@ -4,9 +4,11 @@ Imports Productivity.ChangeLog
 Imports Microsoft.Win32
 Public Class Form1
     ''' <summary>
-    ''' Application.Exit closes every open form, including ones opened with Show from the tiles.
+    ''' Application.Exit closes every open form, including ones opened with Show from the tiles. It
+    ''' raises FormClosing on this form again, so the handler is removed first and Exit runs once.
     ''' </summary>
     Private Sub Form1_FormClosing(sender As System.Object, e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
+        RemoveHandler MyBase.FormClosing, AddressOf Form1_FormClosing
         Application.Exit()
         splash.Close()
     End Sub
@@ -226,7 +228,7 @@ Public Class Form1
         Process.Start("Scheduler.exe")
     End Sub
 
-    Private Sub TileGroupElement3_Click(sender As System.Object, e As System.EventArgs) Handles TileGroupElement3.Click
+    Private Sub TileGroupElement3_Click(sender As System.Object, e As System.EventArgs) Handles TileGroupElement3.Click, RadTileElement12.Click
         Try
             Process.Start("FlashCards.exe")
         Catch ex As Exception

@@ -1,0 +1,3 @@
+Public Class ChangeLog
+
+End Class

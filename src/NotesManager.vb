@@ -1,4 +1,3 @@
-Imports System.IO
 Public Class NotesManager
     ''' <summary>
     ''' Each note is a text file named by its title in this folder, under the user's documents folder.

@@ -1,5 +1,3 @@
-Imports System.IO
-
 Public Class NotesManagerTests
     Inherits UiTest
     Private ReadOnly folder As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())

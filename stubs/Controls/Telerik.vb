@@ -1,6 +1,5 @@
 ' Stand-in for Telerik UI for WinForms, which the NuGet registry here does not serve: only the
 ' types and members that Form1's designer file uses, drawn with plain Windows Forms.
-Imports System.ComponentModel
 
 Namespace Telerik.WinControls
     ''' <summary>
@@ -113,7 +112,7 @@ Namespace Telerik.WinControls.UI
     ''' </summary>
     Public Class RadPanorama
         Inherits RadControl
-        Private Const Margin As Integer = 20, HeaderHeight As Integer = 40, Gap As Integer = 6
+        Private Const Edge As Integer = 20, HeaderHeight As Integer = 40, Gap As Integer = 6
         Private ReadOnly scrollBar As New HScrollBar With {.Dock = DockStyle.Bottom, .Visible = False}
         Private ReadOnly headerFont As New Font(FontFamily.GenericSansSerif, 14)
 
@@ -151,11 +150,11 @@ Namespace Telerik.WinControls.UI
         ''' </summary>
         Protected Overrides Sub OnLayout(e As LayoutEventArgs)
             MyBase.OnLayout(e)
-            Dim top As Integer = If(ShowGroups, HeaderHeight, Margin)
-            If ScrollBarAlignment = HorizontalScrollAlignment.Near Then top += scrollBar.Height
-            Dim rowHeight As Integer = Math.Max(1, (Height - scrollBar.Height - top - Margin) \ Math.Max(1, RowsCount))
+            Dim header As Integer = If(ShowGroups, HeaderHeight, Edge)
+            Dim rowHeight As Integer = Math.Max(1, (Height - scrollBar.Height - header - Edge) \ Math.Max(1, RowsCount))
+            Dim top As Integer = header + If(ScrollBarAlignment = HorizontalScrollAlignment.Near, scrollBar.Height, 0)
             Dim columnWidth As Integer = rowHeight \ 2
-            Dim left As Integer = Margin
+            Dim left As Integer = Edge
             For Each group As TileGroupElement In Groups
                 Dim columns As Integer = 0
                 For Each tile As RadTileElement In group.Items
@@ -165,9 +164,9 @@ Namespace Telerik.WinControls.UI
                 Next
                 Dim headerWidth As Integer = If(ShowGroups, TextRenderer.MeasureText(group.Text, headerFont).Width, 0)
                 group.Bounds = New Rectangle(left, top - HeaderHeight, Math.Max(columns * columnWidth, headerWidth), HeaderHeight + group.RowsCount * rowHeight)
-                left = group.Bounds.Right + Margin * 2
+                left = group.Bounds.Right + Edge * 2
             Next
-            scrollBar.Maximum = left - Margin
+            scrollBar.Maximum = left - Edge
             scrollBar.LargeChange = Math.Max(1, Width)
             scrollBar.SmallChange = Math.Max(1, columnWidth)
             scrollBar.Visible = scrollBar.Maximum > Width

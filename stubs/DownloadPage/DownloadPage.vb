@@ -1,9 +1,6 @@
 ' Stand-in for the download page that Form1's update check reads, which this machine cannot reach:
 ' a small web server on 127.0.0.1 that answers every GET with a page giving the latest version.
 ' Usage: mono DownloadPage.exe PORT VERSION
-Imports System.IO
-Imports System.Net
-Imports System.Net.Sockets
 
 Public Module DownloadPage
     Sub Main(args As String())

@@ -124,13 +124,19 @@ Public Class Form1
             If MessageBox.Show("A font that is required by the application is missing from your computer. Would you like to install it now?", "Productivity", MessageBoxButtons.YesNo, MessageBoxIcon.Warning) = Windows.Forms.DialogResult.Yes Then
                 ' The relative file name resolves against the working directory and opens through
                 ' its shell file association.
-                Process.Start("Wingdings 2.ttf")
+                Try
+                    Process.Start("Wingdings 2.ttf")
+                Catch
+                End Try
             End If
         End If
     End Sub
 
     Private Sub MetroTile14_Click(sender As System.Object, e As System.EventArgs) Handles MetroTile14.Click
-        Process.Start("NapAlarm.exe")
+        Try
+            Process.Start("NapAlarm.exe")
+        Catch
+        End Try
     End Sub
 
     Private Sub RadTileElement1_Click(sender As System.Object, e As System.EventArgs) Handles RadTileElement1.Click
@@ -201,7 +207,10 @@ Public Class Form1
     End Sub
 
     Private Sub RadTileElement10_Click(sender As System.Object, e As System.EventArgs) Handles RadTileElement10.Click
-        Process.Start("NapAlarm.exe")
+        Try
+            Process.Start("NapAlarm.exe")
+        Catch
+        End Try
     End Sub
 
     ''' <summary>
@@ -225,7 +234,10 @@ Public Class Form1
     End Sub
 
     Private Sub TileGroupElement2_Click(sender As System.Object, e As System.EventArgs) Handles TileGroupElement2.Click
-        Process.Start("Scheduler.exe")
+        Try
+            Process.Start("Scheduler.exe")
+        Catch
+        End Try
     End Sub
 
     Private Sub TileGroupElement3_Click(sender As System.Object, e As System.EventArgs) Handles TileGroupElement3.Click, RadTileElement12.Click
@@ -255,20 +267,19 @@ Public Class Form1
             ' 15 + 1 + 1), which moves s to the first character after the marker.
             Dim s As Integer = InStr(result, "itemprop=" & Chr(34) & "softwareVersion" & Chr(34) & ">") - 1
             s += 27 'Change value here if the softpedia site changes!
-            ' Exactly three characters are taken, so a version such as 2.5 is read whole, while a
-            ' longer one such as 2.10 is read as 2.1.
-            version = result.Substring(s, 3)
+            ' The version runs up to the next tag, so a version such as 2.10 is read whole.
+            version = result.Substring(s, result.IndexOf("<"c, s) - s)
             Dim TextString As New Text.StringBuilder
             ' Reading a control on the About default instance creates that form if needed without
-            ' showing it. Its label text must parse as a Double.
+            ' showing it. Its label text must parse as a version.
             TextString.AppendLine("Your version: " & About.lblVersion.Text)
             TextString.AppendLine("Latest Version: " & version)
             TextString.AppendLine()
 
 
-            ' Both strings go through CDbl. If either does not parse, the exception falls to the
-            ' empty Catch and no prompt is shown.
-            If CDbl(version) > CDbl(About.lblVersion.Text) Then
+            ' Both strings are compared as versions, part by part, so 2.10 is newer than 2.9. If
+            ' either does not parse, the exception falls to the empty Catch and no prompt is shown.
+            If New System.Version(version) > New System.Version(About.lblVersion.Text) Then
                 TextString.AppendLine("A new version is available! Go to download page?")
 
                 If MessageBox.Show(TextString.ToString, "Productivity", MessageBoxButtons.YesNo, Windows.Forms.MessageBoxIcon.Information) = Windows.Forms.DialogResult.Yes Then
@@ -277,6 +288,8 @@ Public Class Form1
             End If
 
         Catch
+        Finally
+            webCli.Dispose()
         End Try
 
     End Sub

@@ -48,7 +48,7 @@ Public Class Workout
     End Sub
 
     ''' <summary>
-    ''' Any stage outside 2 to 12 shows the congratulation and closes the form.
+    ''' Any stage outside 2 to 12 stops the countdown, shows the congratulation and closes the form.
     ''' </summary>
     Private Sub SetNextStage()
         If stage = 2 Then
@@ -85,6 +85,7 @@ Public Class Workout
             PictureBox1.Image = My.Resources.Stage12
             Label1.Text = "Side planks"
         Else
+            Timer1.Stop()
             MessageBox.Show("Congratulations! You have successfully completed the workout!", "Productivity")
             Me.Close()
         End If

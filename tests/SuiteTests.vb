@@ -28,6 +28,13 @@ Public Class SuiteTests
         Process.GetProcessById(started.Key).Kill()
     End Sub
 
+    <Fact>
+    Sub TilesOfProgramsMissingFromTheWorkingFolderDoNothing()
+        Environment.CurrentDirectory = Path.GetTempPath()
+        Program.Forms.Form1.RadTileElement10.PerformClick()
+        Program.Forms.Form1.TileGroupElement2.PerformClick()
+    End Sub
+
     ''' <summary>
     ''' Shows the main window with the download page giving that version, and lets its update check run.
     ''' </summary>
